@@ -6,14 +6,14 @@ Module modFunctions
     Public Declare Function IsDebuggerPresent Lib "kernel32.dll" () As Integer
     Public Declare Sub OutputDebugString Lib "kernel32.dll" Alias "OutputDebugStringA" (ByVal lpOutputString As String)
     ''' <summary>
-    ''' Returns the running assembly's folder with its trailing backslash, e.g. "C:\App\setup.exe"
-    ''' gives "C:\App\", so callers append file names directly.
+    ''' Returns the running assembly's folder with its trailing directory separator, e.g. "C:\App\setup.exe"
+    ''' gives "C:\App\" and "/app/setup.exe" gives "/app/", so callers append file names directly.
     ''' </summary>
     Public Function AppPath() As String
         Dim XName As String
         XName = System.Reflection.Assembly.GetExecutingAssembly.Location
         Dim I As Integer
-        I = InStrRev(XName, "\")
+        I = InStrRev(XName, Path.DirectorySeparatorChar)
         AppPath = Left(XName, I)
     End Function
     Public Function ReadXML(ByVal FileName As String, ByVal ParamArray Path() As String) As String
