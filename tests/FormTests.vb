@@ -68,8 +68,10 @@ Public Class FormTests
     <InlineData("other", "French.lng")>
     <InlineData("german", "")>
     Public Sub OkWritesChoiceAndEnds(ByVal strMode As String, ByVal strExpected As String)
+        WriteChoice(New String("x"c, 100) & ".lng")
         Assert.Equal(0, RunChild(strMode))
         Assert.Equal(strExpected, ReadXML(strDir & "Language.xml", "Language", "FileName"))
+        Assert.EndsWith("</Language>" & vbCrLf, File.ReadAllText(strDir & "Language.xml"))
     End Sub
 
     <Fact>
