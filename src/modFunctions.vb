@@ -10,11 +10,11 @@ Module modFunctions
     ''' gives "C:\App\" and "/app/setup.exe" gives "/app/", so callers append file names directly.
     ''' </summary>
     Public Function AppPath() As String
-        Dim XName As String
-        XName = System.Reflection.Assembly.GetExecutingAssembly.Location
+        Dim strLocation As String
+        strLocation = System.Reflection.Assembly.GetExecutingAssembly.Location
         Dim I As Integer
-        I = InStrRev(XName, Path.DirectorySeparatorChar)
-        AppPath = Left(XName, I)
+        I = InStrRev(strLocation, Path.DirectorySeparatorChar)
+        AppPath = Left(strLocation, I)
     End Function
     Public Function ReadXML(ByVal FileName As String, ByVal ParamArray Path() As String) As String
         On Error GoTo Errorhandler
